@@ -76,6 +76,27 @@ Public Class Form1Tests
         Next
     End Sub
 
+    <Test>
+    Public Sub TilesOpenTheirAddressesThroughExplorer()
+        Dim log = IO.Path.GetTempFileName()
+        Dim stubs = IO.Path.GetFullPath(IO.Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "stubs"))
+        Environment.SetEnvironmentVariable("EXPLORER_LOG", log)
+        Environment.SetEnvironmentVariable("PATH", stubs & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        For tile = 5 To 9
+            Raise(Window.Controls("PictureBox" & tile), "OnClick", EventArgs.Empty)
+        Next
+        Dim deadline = Date.Now.AddSeconds(10)
+        While IO.File.ReadAllLines(log).Length < 5 AndAlso Date.Now < deadline
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.That(IO.File.ReadAllLines(log), [Is].EquivalentTo({
+            "http://www.facebook.com/sample.profile",
+            "https://twitter.com/sample_profile",
+            "https://soundcloud.com/sample-profile",
+            "https://plus.google.com/u/0/000000000000000000000/posts",
+            "http://www.youtube.com/channel/SAMPLE_CHANNEL_ID?feature=guide"}))
+    End Sub
+
 End Class
 
 ' End ends the whole process, so the program runs on its own, with no other Form1 open, and Button3 is

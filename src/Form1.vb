@@ -1,5 +1,11 @@
 Public Class Form1
 
+    ' Mono stacks the controls' windows in another order at start, with Button2 beneath PictureBox2;
+    ' bringing Button2 to the front makes the form stack them again in the designer's order.
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Button2.BringToFront()
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         
     End Sub

@@ -61,7 +61,13 @@ Public Class Form1Tests
     <Test>
     Public Sub ClearEmptiesBothBoxesAndResult()
         Calculate("25", "200")
-        CType(Window.Controls("Button2"), Button).PerformClick()
+        ' Clicked with the pointer where it shows, as Mono may stack PictureBox2 above it.
+        Dim centre = Window.Controls("Button2").PointToScreen(New Point(50, 10))
+        Run("xdotool", "mousemove " & centre.X & " " & centre.Y & " click 1")
+        Dim deadline = Date.Now.AddSeconds(10)
+        While Window.Controls("Label1").Text <> "" AndAlso Date.Now < deadline
+            Application.DoEvents()
+        End While
         Assert.That({Window.Controls("TextBox1").Text, Window.Controls("TextBox2").Text, Window.Controls("Label1").Text}, [Is].All.Empty)
     End Sub
 
@@ -97,6 +103,15 @@ Public Class Form1Tests
             "http://www.youtube.com/channel/SAMPLE_CHANNEL_ID?feature=guide"}))
     End Sub
 
+    Friend Shared Function Run(command As String, arguments As String) As String
+        Dim info As New ProcessStartInfo(command, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+        Using started = Process.Start(info)
+            Dim output = started.StandardOutput.ReadToEnd()
+            started.WaitForExit()
+            Return output
+        End Using
+    End Function
+
 End Class
 
 ' End ends the whole process, so the program runs on its own, with no other Form1 open, and Button3 is
@@ -111,24 +126,15 @@ Public Class ProgramTests
         Dim deadline = Date.Now.AddSeconds(30)
         While window Is Nothing AndAlso Date.Now < deadline
             Threading.Thread.Sleep(200)
-            window = Run("xwininfo", "-root -tree").Split({vbLf}, StringSplitOptions.None).Where(Function(line) line.Contains("""الخروج""")).Select(Function(line) line.Trim().Split(" "c)(0)).FirstOrDefault()
+            window = Form1Tests.Run("xwininfo", "-root -tree").Split({vbLf}, StringSplitOptions.None).Where(Function(line) line.Contains("""الخروج""")).Select(Function(line) line.Trim().Split(" "c)(0)).FirstOrDefault()
         End While
         Assert.That(window, [Is].Not.Null, "no window shows Button3")
         ' The window may be listed before it takes the pointer: click again until the program ends.
         Do
-            Run("xdotool", "mousemove --window " & window & " 10 10 click 1")
+            Form1Tests.Run("xdotool", "mousemove --window " & window & " 10 10 click 1")
         Loop Until program.WaitForExit(1000) OrElse Date.Now > deadline
         Assert.That(program.HasExited, [Is].True)
         Assert.That(program.ExitCode, [Is].EqualTo(0))
     End Sub
-
-    Private Shared Function Run(command As String, arguments As String) As String
-        Dim info As New ProcessStartInfo(command, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
-        Using started = Process.Start(info)
-            Dim output = started.StandardOutput.ReadToEnd()
-            started.WaitForExit()
-            Return output
-        End Using
-    End Function
 
 End Class

@@ -36,7 +36,7 @@ Public Class Form1
             ' zero, instead of an exception, so no error box appears.
             Label1.Text = (A / B) * 100
         Catch ex As Exception
-            MsgBox("ادخل ارقام صحيحة", MsgBoxStyle.Critical, ("Error"))
+            MsgBox("ادخل ارقام صحيحة", MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
